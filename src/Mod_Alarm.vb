@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Module Mod_Alarm
+Partial Module Mod_Alarm
 	''' <summary>
 	''' Bounds are inclusive: seven slots, 0 to 6.
 	''' </summary>
