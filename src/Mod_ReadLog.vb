@@ -61,7 +61,7 @@ Module Mod_ReadLog
                                         "Gen UCA", "Gen UA", "Gen UB", _
                                         "Gen UC", "Gen Frequency", "Current A", _
                                         "Current B", "Current C", "Total Active Power", _
-                                        "Total Reactive Power", "Total Apparent Powe", "Average Power Factor", _
+                                        "Total Reactive Power", "Total Apparent Power", "Average Power Factor", _
                                         "Engine Speed", "Battery Voltage", "Charger Voltage", _
                                         "Temperature Sensor", "Pressure Sensor", "Fuel Level Sensor", _
                                         "Flexible Sensor 1", "Flexible Sensor 2"}
