@@ -20,11 +20,16 @@ Partial Class MainForm
     Private Sub InitializeComponent()
         Me.mnuMain = New System.Windows.Forms.MenuStrip()
         Me.mnuFile = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuOpen = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuLanguage = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuChinese = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuEnglish = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuTraditional = New System.Windows.Forms.ToolStripMenuItem()
         Me.lvwItem = New System.Windows.Forms.ListView()
+        Me.lvwData = New System.Windows.Forms.ListView()
+        Me.lvwAlarm = New System.Windows.Forms.ListView()
+        Me.colAlarmName = New System.Windows.Forms.ColumnHeader()
+        Me.colAlarmClass = New System.Windows.Forms.ColumnHeader()
         Me.mnuMain.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -35,7 +40,12 @@ Partial Class MainForm
         '
         'mnuFile
         '
+        Me.mnuFile.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuOpen})
         Me.mnuFile.Name = "mnuFile"
+        '
+        'mnuOpen
+        '
+        Me.mnuOpen.Name = "mnuOpen"
         '
         'mnuLanguage
         '
@@ -65,9 +75,37 @@ Partial Class MainForm
         Me.lvwItem.Size = New System.Drawing.Size(200, 536)
         Me.lvwItem.View = System.Windows.Forms.View.List
         '
+        'lvwData
+        '
+        Me.lvwData.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvwData.FullRowSelect = True
+        Me.lvwData.HideSelection = False
+        Me.lvwData.MultiSelect = False
+        Me.lvwData.Name = "lvwData"
+        Me.lvwData.View = System.Windows.Forms.View.Details
+        '
+        'lvwAlarm
+        '
+        Me.lvwAlarm.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.colAlarmName, Me.colAlarmClass})
+        Me.lvwAlarm.Dock = System.Windows.Forms.DockStyle.Right
+        Me.lvwAlarm.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.None
+        Me.lvwAlarm.Name = "lvwAlarm"
+        Me.lvwAlarm.Size = New System.Drawing.Size(300, 536)
+        Me.lvwAlarm.View = System.Windows.Forms.View.Details
+        '
+        'colAlarmName
+        '
+        Me.colAlarmName.Width = 210
+        '
+        'colAlarmClass
+        '
+        Me.colAlarmClass.Width = 70
+        '
         'MainForm
         '
-        Me.ClientSize = New System.Drawing.Size(800, 560)
+        Me.ClientSize = New System.Drawing.Size(920, 560)
+        Me.Controls.Add(Me.lvwData)
+        Me.Controls.Add(Me.lvwAlarm)
         Me.Controls.Add(Me.lvwItem)
         Me.Controls.Add(Me.mnuMain)
         Me.MainMenuStrip = Me.mnuMain
@@ -80,9 +118,14 @@ Partial Class MainForm
 
     Friend WithEvents mnuMain As System.Windows.Forms.MenuStrip
     Friend WithEvents mnuFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuOpen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuLanguage As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuChinese As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEnglish As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuTraditional As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents lvwItem As System.Windows.Forms.ListView
+    Friend WithEvents lvwData As System.Windows.Forms.ListView
+    Friend WithEvents lvwAlarm As System.Windows.Forms.ListView
+    Friend WithEvents colAlarmName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAlarmClass As System.Windows.Forms.ColumnHeader
 End Class
