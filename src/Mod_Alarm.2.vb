@@ -489,8 +489,8 @@ Partial Module Mod_Alarm
             If InitValue(0) = "HGM9560" Or InitValue(0) = "HGM9580" Then
                 GetActionName(i + 03) = "母排过频警告"
                 GetActionName(i + 04) = "母排欠频警告"
-                GetActionName(i + 05) = "发母排过压警告"
-                GetActionName(i + 06) = "母排欠压警"
+                GetActionName(i + 05) = "母排过压警告"
+                GetActionName(i + 06) = "母排欠压警告"
                 GetActionName(i + 07) = "母排过流警告"
             Else
                 GetActionName(i + 03) = "发电过频警告"
@@ -1350,10 +1350,14 @@ Partial Module Mod_Alarm
             GetActionName(i + 14) = "過功率警告"
             GetActionName(i + 15) = "ECU警告"
 
-            ' In this branch offsets 0 and 1, entries 336 and 337, read 發電 whatever the model.
             i = i + 16
-            GetActionName(i + 00) = "發電缺相警告"
-            GetActionName(i + 01) = "發電逆相序警告"
+            If InitValue(0) = "HGM9560" Or InitValue(0) = "HGM9580" Then
+                GetActionName(i + 00) = "母排缺相警告"
+                GetActionName(i + 01) = "母排逆相序警告"
+            Else
+                GetActionName(i + 00) = "發電缺相警告"
+                GetActionName(i + 01) = "發電逆相序警告"
+            End If
             GetActionName(i + 02) = "同步失敗報警"
             GetActionName(i + 03) = "電流不平衡警告"
             GetActionName(i + 04) = "接地故障警告"
@@ -1375,7 +1379,7 @@ Partial Module Mod_Alarm
             GetActionName(i + 12) = "油壓傳感器開路"
             GetActionName(i + 13) = "油壓高警告"
             GetActionName(i + 14) = "油壓低警告"
-            GetActionName(i + 15) = "市电输出功率限制"
+            GetActionName(i + 15) = "市電輸出功率限制"
 
             i = i + 16
             GetActionName(i + 00) = "液位傳感器開路"
@@ -2026,7 +2030,7 @@ Partial Module Mod_Alarm
 
             i = i + 16
             GetActionName(i + 0) = "Over Current"
-            GetActionName(i + 1) = "Maintenance 2 Due"
+            GetActionName(i + 1) = "Maintenance Due"
             GetActionName(i + 2) = "Reverse Power"
             GetActionName(i + 3) = "Over Power"
 
