@@ -1,14 +1,3 @@
-Partial Module Mod_Alarm
-    Public Enum Action As Byte
-        报警停机            ' 0
-        跳闸停机            ' 1
-        不停机              ' 2
-        警告                ' 3
-        指示                ' 4
-        总数                ' 5
-    End Enum
-
-End Module
 Module Mod_Common
     Function Cint16(ByVal Data As UInt16) As Int16
         If Data > Int16.MaxValue Then
