@@ -27,10 +27,10 @@ Public Class LanguageHelper
             ' method return False.
             Threading.Thread.CurrentThread.CurrentUICulture = CultureInfo.GetCultureInfo(languageName)
             Threading.Thread.CurrentThread.CurrentCulture = CultureInfo.GetCultureInfo(languageName)
-            Dim res As New ComponentResourceManager(frm.[GetType]())
+            Dim res As New ComponentResourceManager(frm.GetType())
             ' "$this" is the resource key for the form's own properties.
             res.ApplyResources(frm, "$this")
-            ApplyResouce(frm, res)
+            ApplyResource(frm, res)
             Return True
         Catch ex As Exception
             Return False
@@ -38,29 +38,29 @@ Public Class LanguageHelper
 
     End Function
 
-    Private Shared Sub ApplyResouce(ByVal control As Control, ByVal res As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal control As Control, ByVal res As ComponentResourceManager)
         For Each ctl As Control In control.Controls
             ' Resources are looked up by control Name.
             res.ApplyResources(ctl, ctl.Name)
 
-            Call ApplyResouce(ctl, res)
+            Call ApplyResource(ctl, res)
             ' ToolStrip items are not child controls, so the cast selects the overload that walks
             ' them.
             If ctl.GetType() Is GetType(ToolStrip) Or ctl.GetType().IsSubclassOf(GetType(ToolStrip)) Then
-                Call ApplyResouce(DirectCast(ctl, ToolStrip), res)
+                Call ApplyResource(DirectCast(ctl, ToolStrip), res)
             End If
         Next
     End Sub
-    Private Shared Sub ApplyResouce(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal toolstrip As ToolStrip, ByVal resources As ComponentResourceManager)
         If toolstrip.Items.Count > 0 Then
             Dim item As ToolStripItem
             For Each item In toolstrip.Items
-                Call ApplyResouce(item, resources)
+                Call ApplyResource(item, resources)
             Next
         End If
     End Sub
 
-    Private Shared Sub ApplyResouce(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
+    Private Shared Sub ApplyResource(ByVal item As ToolStripItem, ByVal resources As ComponentResourceManager)
         resources.ApplyResources(item, item.Name)
         ' Recursing into drop-down items localizes every nested menu level.
         If item.GetType().IsSubclassOf(GetType(ToolStripDropDownItem)) Then
@@ -68,7 +68,7 @@ Public Class LanguageHelper
             If dropdown.DropDownItems.Count > 0 Then
                 Dim subitem As ToolStripItem
                 For Each subitem In dropdown.DropDownItems
-                    Call ApplyResouce(subitem, resources)
+                    Call ApplyResource(subitem, resources)
                 Next
             End If
         End If
