@@ -29,7 +29,7 @@ Module Mod_Common
     ''' <returns>该位的状态，0/假 or 1/真</returns>
     Public Function BitDataN(ByVal D As UInt16, ByVal d1 As UInt16) As Boolean
         ' Only the low four bits of d1 count, so bit 17 reads bit 1.
-        Return IIf(((BitData(D) >> (d1 And &HF)) And &H1UI) = 1, True, False)
+        Return ((BitData(D) >> (d1 And &HF)) And &H1UI) = 1
     End Function
     ''' <summary>
     ''' Scales in place, so every call divides again; run it once per loaded data set.
