@@ -8,7 +8,7 @@ Partial Module Mod_Alarm
     ''' same event in every language. The table reflects the setting and the model at the moment of
     ''' the call, so this Sub has to run again after either of them changes.
     ''' </summary>
-    Public Sub AlarmName()   '告馨名称
+    Public Sub AlarmName()   '告警名称
         Dim i, t, m As Integer
         Dim sName As String
         ' ReDim without Preserve discards any earlier table, so every call starts from 752 empty
@@ -28,7 +28,7 @@ Partial Module Mod_Alarm
             GetActionName(3) = "公共跳闸停机报警"
             GetActionName(4) = "公共跳闸不停机"
             GetActionName(5) = "公共跳闸停机报警和公共停机报警"
-            GetActionName(6) = ("保留")
+            GetActionName(6) = "保留"
             GetActionName(7) = "保留"
             GetActionName(8) = "系统在手动试机模式"   '8
             GetActionName(9) = "系统在自动模式"        '9
@@ -924,7 +924,7 @@ Partial Module Mod_Alarm
             GetActionName(3) = "公共跳閘停機報警"
             GetActionName(4) = "公共跳閘不停機"
             GetActionName(5) = "公共跳閘停機報警和公共停機報警"
-            GetActionName(6) = ("保留")
+            GetActionName(6) = "保留"
             GetActionName(7) = "保留"
             GetActionName(8) = "系統在手動試機模式"   '8
             GetActionName(9) = "系統在自動模式"        '9
