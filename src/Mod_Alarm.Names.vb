@@ -17,9 +17,9 @@ Partial Module Mod_Alarm
         ' Nothing. Code that reads the table has to cope with Nothing.
         ReDim GetActionName(751)
         i = 0
-        ' Language 0 is Simplified Chinese. The later branches test 2 and then 1. Any other value
-        ' runs none of them, and the table stays empty.
-        If My.Settings.Language = 0 Then
+        ' The branches test 简体中文, then 繁体中文, then 英文. Any other value runs none of them,
+        ' and the table stays empty.
+        If My.Settings.Language = Language.简体中文 Then
             ' Block 0, entries 0 to 15, holds the common alarms and the current mode. These use
             ' literal indices and do not depend on the model.
             GetActionName(0) = "公共报警"
@@ -915,7 +915,7 @@ Partial Module Mod_Alarm
                 GetActionName(i + CInt([Enum].Parse(GetType(JianKong45), sName))) = "保留"
             Next
 
-        ElseIf My.Settings.Language = 2 Then '如果是亚洲繁体中文
+        ElseIf My.Settings.Language = Language.繁体中文 Then '如果是亚洲繁体中文
             ' Language 2 branch, Traditional Chinese. The block starts match the Simplified
             ' branch, so a slot moved in one branch has to be moved in the other two as well.
             GetActionName(0) = "公共報警"
@@ -1725,7 +1725,7 @@ Partial Module Mod_Alarm
                 GetActionName(i + CInt([Enum].Parse(GetType(JianKong45), sName))) = "保留"
             Next
 
-        ElseIf My.Settings.Language = 1 Then                         '如果是英语
+        ElseIf My.Settings.Language = Language.英文 Then                         '如果是英语
             ' Language 1 branch, English. It uses the same block starts as the two Chinese
             ' branches.
             GetActionName(00) = "Common Alarm"
